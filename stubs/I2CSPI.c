@@ -116,7 +116,8 @@ int I2C_SetFrequency(int frequency)
     return STATUS_OK;
 }
 
-unsigned char I2C_WriteArray(unsigned char address, short subaddress, short count, unsigned char *data)
+/* Writes or reads count bytes from subaddress on, leaving the pointer after the last one. */
+static unsigned char transfer(unsigned char address, short subaddress, short count, unsigned char *data, int writing)
 {
     unsigned char status = address_device(address);
     int i;
@@ -124,22 +125,22 @@ unsigned char I2C_WriteArray(unsigned char address, short subaddress, short coun
     if (status != STATUS_OK)
         return status;
     selected->pointer = (unsigned char)subaddress;
-    for (i = 0; i < count; i++)
-        selected->eeprom[selected->pointer++] = data[i];
+    for (i = 0; i < count; i++, selected->pointer++)
+        if (writing)
+            selected->eeprom[selected->pointer] = data[i];
+        else
+            data[i] = selected->eeprom[selected->pointer];
     return STATUS_OK;
+}
+
+unsigned char I2C_WriteArray(unsigned char address, short subaddress, short count, unsigned char *data)
+{
+    return transfer(address, subaddress, count, data, 1);
 }
 
 unsigned char I2C_ReadArray(unsigned char address, short subaddress, short count, unsigned char *data)
 {
-    unsigned char status = address_device(address);
-    int i;
-
-    if (status != STATUS_OK)
-        return status;
-    selected->pointer = (unsigned char)subaddress;
-    for (i = 0; i < count; i++)
-        data[i] = selected->eeprom[selected->pointer++];
-    return STATUS_OK;
+    return transfer(address, subaddress, count, data, 0);
 }
 
 unsigned char I2C_WriteByte(unsigned char address, unsigned char subaddress, unsigned char data)
