@@ -26,7 +26,7 @@ Public Class Form1
 
 #Region "Communications Functions"
     '************************************************************************************
-    '** Procedure: Command13_Click
+    '** Procedure: FindDevices_Click
     '**
     '** Description: Finds all of the attached USB-I2C/SPI adapters.  Display the number
     '**     found and adds the serial numbers into the Combo box in the form (Combo1) so
@@ -38,7 +38,7 @@ Public Class Form1
     '** Returns:   Nothing
     '**
     '************************************************************************************
-    Private Sub Command13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindDevices.Click
+    Private Sub FindDevices_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindDevices.Click
         ' Five slots, indices 0 to 4, for the serial numbers written from Serial(0) onward.
         Dim Serial(4) As Integer
         Dim status As Integer
@@ -59,7 +59,7 @@ Public Class Form1
     End Sub
 
     '************************************************************************************
-    '** Procedure: Command6_Click
+    '** Procedure: SendByte_Click
     '**
     '** Description: Sends a byte to the I2C device at the address in the command box
     '**     (Text8).
@@ -70,7 +70,7 @@ Public Class Form1
     '** Returns:   Nothing
     '**
     '************************************************************************************
-    Private Sub Command6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendByte.Click
+    Private Sub SendByte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendByte.Click
         Dim Status As Byte
         ' CByte("&H" & text) reads the box as hex. The boxes allow two characters, so values run
         ' from 00 to FF. An empty or non-hex entry throws an InvalidCastException. Text8 holds the
