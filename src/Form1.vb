@@ -93,7 +93,7 @@ Public Class Form1
     '**
     '************************************************************************************
     Private Sub Combo1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo1.SelectedIndexChanged
-        SelectBySerialNumber(Str(CDbl(Combo1.Text)))
+        SelectBySerialNumber(CInt(Combo1.Text))
     End Sub
 
     '************************************************************************************
